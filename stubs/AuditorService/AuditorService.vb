@@ -217,7 +217,7 @@ Public Class AuditorService
     End Function
 
     Private Sub Fault(context As HttpListenerContext, code As String, message As String)
-        Reply(context, 500, New XElement(Soap + "Fault", New XElement("faultcode", code), New XElement("faultstring", message)))
+        Reply(context, 500, New XElement(Soap + "Fault", New XElement("faultcode", code), New XElement("faultstring", message), New XElement("detail")))
     End Sub
 
     Private Sub Reply(context As HttpListenerContext, status As Integer, body As XElement)
