@@ -45,18 +45,9 @@ Public Class AuditorService
         serving.Start()
     End Sub
 
-    Public Sub [Stop]()
-        listener.Close()
-    End Sub
-
     Private Sub Serve()
         Do
-            Dim context As HttpListenerContext
-            Try
-                context = listener.GetContext()
-            Catch ex As Exception When Not listener.IsListening
-                Return
-            End Try
+            Dim context = listener.GetContext()
             Try
                 Handle(context)
             Catch ex As ArgumentException
